@@ -23,9 +23,9 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim locc As Point
-        ' Same point as Button2's designer location; change both together.
-        locc.X = 178
-        locc.Y = 191
-        Button2.Location = locc
+        ' Puts Button1 back at its designer location; change both together.
+        locc.X = 94
+        locc.Y = 148
+        Button1.Location = locc
     End Sub
 End Class
