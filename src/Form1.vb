@@ -22,10 +22,10 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim locc As Point
+        Dim loc As Point
         ' Puts Button1 back at its designer location; change both together.
-        locc.X = 94
-        locc.Y = 148
-        Button1.Location = locc
+        loc.X = 94
+        loc.Y = 148
+        Button1.Location = loc
     End Sub
 End Class
